@@ -49,6 +49,10 @@ Namespace Qualatia_DataBaseDataSetTableAdapters
             Dim backupDataSet As DataSet = Nothing
             If Me.BackupDataSetBeforeUpdate Then backupDataSet = dataSet.Copy()
             Dim savedRows As New Global.System.Collections.Generic.List(Of DataRow)()
+            Dim addedRows As New Global.System.Collections.Generic.List(Of DataRow)()
+            For Each table As DataTable In dataSet.Tables
+                addedRows.AddRange(table.Select(Nothing, Nothing, DataViewRowState.Added))
+            Next
             Dim result As Integer = 0
             Dim wasClosed As Boolean = (connection.State = ConnectionState.Closed)
             If wasClosed Then connection.Open()
@@ -70,6 +74,12 @@ Namespace Qualatia_DataBaseDataSetTableAdapters
                 If (Not (backupDataSet) Is Nothing) Then
                     dataSet.Clear()
                     dataSet.Merge(backupDataSet)
+                Else
+                    ' Rows whose insert was rolled back are new again, so that the next save inserts them.
+                    For Each row As DataRow In addedRows
+                        row.AcceptChanges()
+                        row.SetAdded()
+                    Next
                 End If
                 Throw
             Finally
@@ -80,7 +90,8 @@ Namespace Qualatia_DataBaseDataSetTableAdapters
 
         Private Shared Function SaveRows(ByVal adapter As Global.System.Data.SqlClient.SqlDataAdapter, ByVal table As DataTable, ByVal state As DataViewRowState, ByVal savedRows As Global.System.Collections.Generic.List(Of DataRow)) As Integer
             If (adapter Is Nothing) Then Return 0
-            Dim rows() As DataRow = table.Select(Nothing, Nothing, state)
+            ' A row inserted earlier in this save counts as modified once the insert has refreshed it.
+            Dim rows() As DataRow = table.Select(Nothing, Nothing, state).Except(savedRows).ToArray()
             savedRows.AddRange(rows)
             Return adapter.Update(rows)
         End Function
