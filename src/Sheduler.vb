@@ -1,7 +1,9 @@
 Public Class Sheduler
 
     Private Sub SheduleBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles SheduleBindingNavigatorSaveItem.Click
-        ' Validate and EndEdit commit the grid's pending edit, else UpdateAll misses it.
+        ' Validate and EndEdit commit the grid's pending edit, else UpdateAll misses it. Mono's Validate
+        ' does nothing, so the grid ends its edit first.
+        Me.SheduleDataGridView.EndEdit()
         Me.Validate()
         Me.SheduleBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Qualatia_DataBaseDataSet)

@@ -106,8 +106,12 @@ Public Class ScreenTests
     Public Sub ShedulerSavesAnEditedTime()
         Using form As New Sheduler()
             form.Show()
-            Dim edited As TimeSpan = New TimeSpan(6, 0, 0).Add(TimeSpan.FromMinutes(Date.Now.Minute))
-            ShedulerCell(form, "Mon_Start").Value = edited
+            Dim edited As New TimeSpan(6, 0, 0)
+            If edited.Equals(ShedulerCell(form, "Mon_Start").Value) Then edited = New TimeSpan(6, 30, 0)
+            ' Typed into the cell, and saved while the cell is still being edited.
+            form.SheduleDataGridView.CurrentCell = ShedulerCell(form, "Mon_Start")
+            form.SheduleDataGridView.BeginEdit(True)
+            form.SheduleDataGridView.EditingControl.Text = edited.ToString()
             form.SheduleBindingNavigatorSaveItem.PerformClick()
             Assert.AreEqual(edited, New SheduleTableAdapter().GetData().Rows(0)("Mon_Start"))
         End Using
@@ -119,7 +123,7 @@ Public Class ScreenTests
             form.Show()
             Dim other As New SheduleTableAdapter()
             Dim table As Qualatia_DataBaseDataSet.SheduleDataTable = other.GetData()
-            table.Rows(0)("Sat_Start") = New TimeSpan(9, Date.Now.Second, 0)
+            table.Rows(0)("Sat_Start") = If(table.Rows(0).IsNull("Sat_Start"), New TimeSpan(9, 0, 0), DBNull.Value)
             Assert.AreEqual(1, other.Update(table))
             ShedulerCell(form, "Mon_Stop").Value = CType(table.Rows(0)("Mon_Stop"), TimeSpan).Add(TimeSpan.FromMinutes(1))
             Assert.Throws(Of DBConcurrencyException)(Sub() form.SheduleBindingNavigatorSaveItem.PerformClick())
