@@ -218,18 +218,22 @@ Public Class TdsSession
                 Dim units(7) As Byte
                 r.Read(units, 0, length)
                 Return TimeText(New TimeSpan(BitConverter.ToInt64(units, 0) * CLng(10 ^ (7 - scale))))
-            Case &HE7, &HEF, &HA7, &HAF ' NVARCHAR, NCHAR, VARCHAR, CHAR
-                Dim maxLength As UShort = r.ReadUInt16()
+            Case &HE7, &HEF, &HA7, &HAF, &H63, &H23 ' NVARCHAR, NCHAR, VARCHAR, CHAR, NTEXT, TEXT
+                Dim isText As Boolean = (type = &H63 OrElse type = &H23)
+                Dim maxLength As Integer = If(isText, r.ReadInt32(), r.ReadUInt16())
                 r.ReadBytes(5) ' collation
                 Dim bytes() As Byte = Nothing
-                If maxLength = &HFFFF Then
+                If isText Then
+                    Dim length As Integer = r.ReadInt32()
+                    If length >= 0 Then bytes = r.ReadBytes(length)
+                ElseIf maxLength = &HFFFF Then
                     bytes = ReadPlp(r)
                 Else
                     Dim length As UShort = r.ReadUInt16()
                     If length <> &HFFFF Then bytes = r.ReadBytes(length)
                 End If
                 If bytes Is Nothing Then Return DBNull.Value
-                Return If(type = &HA7 OrElse type = &HAF, Encoding.GetEncoding(1252), Encoding.Unicode).GetString(bytes)
+                Return If(type = &HE7 OrElse type = &HEF OrElse type = &H63, Encoding.Unicode, Encoding.GetEncoding(1252)).GetString(bytes)
             Case Else
                 Throw New NotSupportedException("Parameters of TDS type 0x" & type.ToString("X2") & " are not supported.")
         End Select
