@@ -50,12 +50,15 @@ Public Class TdsSession
                 Dim type, status As Byte
                 Dim message() As Byte = ReadMessage(type, status)
                 If message Is Nothing Then Exit Do
-                ' A pooled connection that is used again asks for a reset: what it left open is rolled back.
-                If (status And &H18) <> 0 AndAlso inTransaction Then Execute("ROLLBACK") : inTransaction = False
                 Dim r As New BinaryReader(New MemoryStream(message))
                 lastDone = -1
                 statementStart = 0
                 Try
+                    ' A pooled connection that is used again asks for a reset: what it left open is rolled back.
+                    If (status And &H18) <> 0 AndAlso inTransaction Then
+                        inTransaction = False
+                        Execute("ROLLBACK")
+                    End If
                     Select Case type
                         Case PreLogin : WritePreLogin()
                         Case Login7 : Login(message)
@@ -87,8 +90,9 @@ Public Class TdsSession
                 End Try
                 SendReply()
             Loop
-        Catch ex As IOException
-            ' The client went away.
+        Catch ex As Exception
+            ' The client went away, or its connection broke: only this session ends.
+            Console.Error.WriteLine("session ended: " & ex.Message)
         Finally
             database.Dispose()
             client.Dispose()
