@@ -26,8 +26,8 @@ Public Class ScreenTests
     End Sub
 
     ' Runs action while a timer closes, from inside the message loop that the action starts, each screen
-    ' or modal dialog that it opens; returns the names of the forms closed.
-    Private Shared Function FormsOpenedBy(ByVal action As Action) As String()
+    ' or modal dialog that it opens, a dialog with the given answer; returns the names of the forms closed.
+    Private Shared Function FormsOpenedBy(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.Cancel) As String()
         Dim before As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
         Dim opened As New List(Of String)
         Using timer As New Timer With {.Interval = 300}
@@ -35,7 +35,7 @@ Public Class ScreenTests
                                        For Each form As Form In Application.OpenForms.Cast(Of Form)().Except(before).ToList()
                                            If Not form.Modal AndAlso form.GetType().Assembly IsNot GetType(Sheduler).Assembly Then Continue For
                                            opened.Add(form.GetType().Name)
-                                           form.Close()
+                                           If form.Modal Then form.DialogResult = answer Else form.Close()
                                        Next
                                    End Sub
             timer.Start()
@@ -177,6 +177,36 @@ Public Class ScreenTests
             Dim pages As Integer = PreviewPages(form)
             Assert.Greater(pages, 1)
             Assert.AreEqual(pages, PreviewPages(form))
+        End Using
+    End Sub
+
+    ' The text of the next PDF that CUPS-PDF writes into ~/PDF after since, one line for each printed line.
+    Private Shared Function PrintedLines(ByVal since As Date) As String()
+        Dim folder As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        For wait As Integer = 1 To 60
+            Threading.Thread.Sleep(1000)
+            If Not IO.Directory.Exists(folder) Then Continue For
+            Dim pdf As IO.FileInfo = New IO.DirectoryInfo(folder).GetFiles("*.pdf").Where(Function(f) f.LastWriteTime >= since).OrderBy(Function(f) f.LastWriteTime).FirstOrDefault()
+            If pdf Is Nothing OrElse Date.Now - pdf.LastWriteTime < TimeSpan.FromSeconds(2) Then Continue For
+            Using pdftotext As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Return pdftotext.StandardOutput.ReadToEnd().Split({vbLf, vbFormFeed}, StringSplitOptions.RemoveEmptyEntries)
+            End Using
+        Next
+        Return {}
+    End Function
+
+    ' Print, answered OK, prints every line of a report of several pages to the system's printer, as the
+    ' program starts the screen.
+    <Test>
+    Public Sub EventLogPrintsEveryLineOfTheReport()
+        Using form As New VievEventLog()
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then GetType(Program).GetMethod("AdaptToMono", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, {form})
+            form.Show()
+            Pick(form, ReportDay)
+            Pick(form, ReportDay)
+            Dim since As Date = Date.Now.AddSeconds(-1)
+            Assert.AreEqual(1, FormsOpenedBy(Sub() form.Print.PerformClick(), DialogResult.OK).Length)
+            Assert.AreEqual(ReportOf(form).Replace("$HDG", "").Split({vbNewLine}, StringSplitOptions.RemoveEmptyEntries), PrintedLines(since))
         End Using
     End Sub
 
