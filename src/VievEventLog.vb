@@ -66,6 +66,8 @@ Public Class VievEventLog
 
         ListBox1.DrawMode = DrawMode.OwnerDrawFixed
         e.DrawBackground()
+        ' An empty list is drawn with index -1, which names no item to read.
+        If e.Index < 0 Then Exit Sub
         br = Brushes.Black
         ' Each item ends with its event code, so reversing the text brings the code's digits to
         ' the front for Val. For example, an item ending in "2" gives 2 and is drawn orange.
@@ -153,11 +155,12 @@ Public Class VievEventLog
             ' the next.
             If PrintHeight - sz.Height > 0 Then
                 e.Graphics.DrawString(ReportLines(r), PrintFont, Brushes.Black, PR, SF)
+                PrintFont.Dispose()
                 PrintHeight -= CShort(sz.Height)
                 MarginTop += CShort(sz.Height)
                 PR = New RectangleF(MarginLeft, MarginTop, PrintWidth, PrintHeight)
                 LineHeight += 1
-            Else : Exit For
+            Else : PrintFont.Dispose() : Exit For
             End If
         Next
         LPos += LineHeight

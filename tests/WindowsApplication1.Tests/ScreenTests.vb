@@ -135,6 +135,8 @@ Public Class ScreenTests
     Public Sub EventLogListsAndColoursTheEventsOfThePickedDays()
         Using form As New VievEventLog()
             form.Show()
+            ' The empty list, before any pick, is drawn with index -1: its background alone.
+            Assert.AreEqual({Color.White.ToArgb()}, DrawnColours(form, -1).ToArray())
             Pick(form, FirstDay.AddHours(15))
             Assert.AreEqual("Select end date", form.Label2.Text)
             Pick(form, FirstDay.AddDays(1))
