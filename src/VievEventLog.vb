@@ -9,7 +9,7 @@ Public Class VievEventLog
     Dim ReportString As String
     Dim LPos As Int16
 
-    Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub VievEventLog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Label2.Text = "Select start date"
         ' DrawItem only runs in owner-draw mode, so the severity colours depend on this.
         ListBox1.DrawMode = DrawMode.OwnerDrawFixed
@@ -21,7 +21,7 @@ Public Class VievEventLog
         If ComboBox1.SelectedItem = "Alarm events" Then MyCode = 2
     End Sub
 
-    Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.CloseUp
+    Private Sub DateTimePicker1_CloseUp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.CloseUp
         ' The label text also records which date the next pick sets, so changing its wording
         ' breaks the start/end alternation.
         If Label2.Text = "Select start date" Then
