@@ -43,12 +43,12 @@ Public Class VievEventLog
 
     Private Sub LoadListBox()
         Dim MyEventLogTable As Qualatia_DataBaseDataSet.EventLogDataTable
-        Dim MyQualatia_DataBaseDataSetTableAdapters As New Qualatia_DataBaseDataSetTableAdapters.EventLogTableAdapter
+        Dim MyEventLogTableAdapter As New Qualatia_DataBaseDataSetTableAdapters.EventLogTableAdapter
         MyEventLogTable = New Qualatia_DataBaseDataSet.EventLogDataTable
         Dim MyRow As Qualatia_DataBaseDataSet.EventLogRow
         Dim DT As DateTime
 
-        MyQualatia_DataBaseDataSetTableAdapters.Fill(MyEventLogTable)
+        MyEventLogTableAdapter.Fill(MyEventLogTable)
 
         For Each MyRow In MyEventLogTable.Rows
             DT = MyRow.EventTime
