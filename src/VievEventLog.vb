@@ -46,15 +46,13 @@ Public Class VievEventLog
         Dim MyEventLogTableAdapter As New Qualatia_DataBaseDataSetTableAdapters.EventLogTableAdapter
         MyEventLogTable = New Qualatia_DataBaseDataSet.EventLogDataTable
         Dim MyRow As Qualatia_DataBaseDataSet.EventLogRow
-        Dim DT As DateTime
 
         MyEventLogTableAdapter.Fill(MyEventLogTable)
 
         For Each MyRow In MyEventLogTable.Rows
-            DT = MyRow.EventTime
             ' MyCode is a minimum code. 1 lists every event and 2 lists only codes of 2 and up.
             ' Both date bounds are whole days and inclusive.
-            If DT.Date >= t1 And MyRow.EventTime.Date <= t2 And MyRow.EventCode >= MyCode Then
+            If MyRow.EventTime.Date >= t1 And MyRow.EventTime.Date <= t2 And MyRow.EventCode >= MyCode Then
                 ListBox1.Items.Add(MyRow.EventTime.ToString + MyRow.EventContent.ToString + MyRow.EventCode.ToString)
             End If
         Next
