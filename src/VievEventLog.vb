@@ -129,7 +129,7 @@ Public Class VievEventLog
         Dim r As Int16
         Dim SF As New StringFormat(StringFormatFlags.LineLimit)
         Dim ReportLines() As String
-        Dim LineHeight, chFitted, linesFilled As Int16
+        Dim LinesPrinted, chFitted, linesFilled As Int16
         With logPrintDoc.DefaultPageSettings
             PrintHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
             PrintWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
@@ -157,11 +157,11 @@ Public Class VievEventLog
                 PrintHeight -= CShort(sz.Height)
                 MarginTop += CShort(sz.Height)
                 PR = New RectangleF(MarginLeft, MarginTop, PrintWidth, PrintHeight)
-                LineHeight += 1
+                LinesPrinted += 1
             Else : PrintFont.Dispose() : Exit For
             End If
         Next
-        LPos += LineHeight
+        LPos += LinesPrinted
         ' ReportString ends with vbNewLine, so the last split element is empty and is never
         ' printed.
         If LPos < ReportLines.GetUpperBound(0) Then
